@@ -487,7 +487,6 @@ Partial Class Form1
         IC_txtSearch.Location = New Point(1, 5)
         IC_txtSearch.Margin = New Padding(1, 3, 1, 3)
         IC_txtSearch.Name = "IC_txtSearch"
-        IC_txtSearch.PlaceholderText = "Search..."
         IC_txtSearch.Size = New Size(248, 33)
         IC_txtSearch.TabIndex = 0
         ' IC_btnSearch
@@ -573,7 +572,6 @@ Partial Class Form1
         txt_memorysearch.Location = New Point(0, 7)
         txt_memorysearch.Margin = New Padding(0)
         txt_memorysearch.Name = "txt_memorysearch"
-        txt_memorysearch.PlaceholderText = "Search..."
         txt_memorysearch.Size = New Size(250, 33)
         txt_memorysearch.TabIndex = 2
         ' clear_btn

@@ -229,10 +229,7 @@ Public Class UpdateForm
                 .Verb = "runas"
             }
 
-            psi.ArgumentList.Add(path)
-            psi.ArgumentList.Add(Application.StartupPath)
-            psi.ArgumentList.Add(Application.ProductVersion)
-            psi.ArgumentList.Add(LatestVersion)
+            psi.Arguments = String.Join(" ", {path, Application.StartupPath, Application.ProductVersion, LatestVersion}.Select(Function(a) """" & a & """"))
 
             Process.Start(psi)
 

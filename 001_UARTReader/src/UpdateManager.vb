@@ -2,7 +2,14 @@ Imports System.Net.Http
 Imports Newtonsoft.Json
 
 Public Class UpdateManager
-    Private Const StartupUrl As String = "https://updates.example/api/startup.php"
+    Private Const DefaultStartupUrl As String = "https://updates.example/api/startup.php"
+
+    ' The environment variable RMA_STARTUP_URL points the program at another update server.
+    Private Shared ReadOnly Property StartupUrl As String
+        Get
+            Return If(Environment.GetEnvironmentVariable("RMA_STARTUP_URL"), DefaultStartupUrl)
+        End Get
+    End Property
 
     Public Shared Function IsUpdateAvailable(latestVersion As String) As Boolean
         Try
