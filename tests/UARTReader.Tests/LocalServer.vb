@@ -20,7 +20,8 @@ Public NotInheritable Class LocalServer
         BaseUrl = "http://127.0.0.1:" & port & "/"
         listener.Prefixes.Add(BaseUrl)
         listener.Start()
-        Task.Run(AddressOf Serve)
+        Dim thread As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
+        thread.Start()
     End Sub
 
     Private Sub Serve()
