@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft.Web.WebView2.WinForms.WebView2, used where the real control cannot run
 ' (under Mono its window procedure calls user32). It renders no page: it shows the address it
-' was given, and Reload shows that address again.
+' was given, and Reload shows it again with the time of the reload.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -16,7 +16,6 @@ Namespace Microsoft.Web.WebView2.WinForms
         Public Property CreationProperties As Object
         Public Property DefaultBackgroundColor As Color
         Public Property ZoomFactor As Double
-        Public Property ReloadCount As Integer
 
         Public Property Source As Uri
             Get
@@ -24,15 +23,13 @@ Namespace Microsoft.Web.WebView2.WinForms
             End Get
             Set(value As Uri)
                 _source = value
-                ReloadCount = 0
                 Text = "WebView2 stand-in: " & value.ToString()
                 Invalidate()
             End Set
         End Property
 
         Public Sub Reload()
-            ReloadCount += 1
-            Text = "WebView2 stand-in: " & _source.ToString() & " (reloaded " & ReloadCount & ")"
+            Text = "WebView2 stand-in: " & _source.ToString() & " (reloaded at " & DateTime.Now.ToLongTimeString() & ")"
             Invalidate()
         End Sub
 

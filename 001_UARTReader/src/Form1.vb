@@ -221,6 +221,9 @@ Partial Public Class Form1
             MessageBox.Show("Unable to read the database " & fileName & "." & Environment.NewLine & ex.Message, "Database", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
+        ' The grid shows the data file; rows are not added by hand (and Mono's grid fails to size
+        ' its columns around the empty new row).
+        grid.AllowUserToAddRows = False
         bs.DataSource = table
         grid.DataSource = bs
     End Sub

@@ -1,0 +1,47 @@
+Imports System.Drawing
+
+Public Class MenuTests
+    <Fact>
+    Public Sub EachMenuButtonShowsItsPanelFillingTheContentArea()
+        Dim form = OpenForm1("http://127.0.0.1:1/")
+        Dim panels = {form.dashboard_panel, form.UART_Panel, form.ICFinder_Panel, form.Memory_Panel}
+        Dim content = Rectangle.FromLTRB(form.TableLayoutPanel1.Right, form.MenuHeading_Panel.Bottom, form.ClientSize.Width, form.ClientSize.Height)
+        Dim buttons = {Nothing, form.UART_Menubtn, form.ICFinder_Menubtn, form.MemoryFinder_Menubtn}
+
+        For i = 0 To panels.Length - 1
+            buttons(i)?.PerformClick()
+            Application.DoEvents()
+            Assert.Equal({panels(i)}, panels.Where(Function(p) p.Visible))
+            Assert.Equal(content, panels(i).Bounds)
+        Next
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AModuleButtonSaysItIsNotAvailableAndChangesNoPanel()
+        Dim form = OpenForm1("http://127.0.0.1:1/")
+        Dim shown As New List(Of String)
+        Using AnswerDialogs(Sub(dialog)
+                                shown.Add(MessageText(dialog))
+                                dialog.Close()
+                            End Sub)
+            For Each button In {form.Rffe_btn, form.i2c_btn, form.Schematic_btn, form.hwsolution_btn, form.Bitmap_btn}
+                button.PerformClick()
+            Next
+        End Using
+        Assert.Equal({"RFFE Tester", "I2C Reader", "Mobile Schematics", "Hardware Solutions", "Bitmaps"}.Select(Function(name) name & " is not available in this version."), shown)
+        Assert.True(form.dashboard_panel.Visible)
+        Assert.False(form.mblsolutions_btn.Enabled)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheAssistantViewOpensChatGptAndRefreshReloadsIt()
+        Dim form = OpenForm1("http://127.0.0.1:1/")
+        form.UART_Menubtn.PerformClick()
+        Assert.Equal(New Uri("https://chatgpt.com/"), form.AIWebView.Source)
+        form.Btn_Refresh_gpt.PerformClick()
+        Assert.Contains("reloaded", form.AIWebView.Text)
+        form.Close()
+    End Sub
+End Class
