@@ -22,10 +22,11 @@ Partial Public Class Form1
         DashboardTimer = New Timer()
         DashboardImages = New List(Of Image)
         bs = New BindingSource()
+
+        ' Mono gives an auto-sized ToolStripTextBox its default width instead of the designed one.
+        MenuStatus.AutoSize = False
     End Sub
 
-    ' Mono scales the controls to the font but not the tables' absolute row and column sizes, as
-    ' .NET does; without this the header row leaves no room for the menu strip below it.
     ' The window is laid out for the designer's font. Mono scales the controls to its own font
     ' but not the tables' absolute rows and columns, which leaves the menu strip no room; under
     ' Mono the window keeps the sizes it was designed with.
@@ -61,7 +62,11 @@ Partial Public Class Form1
                 Return
             End If
 
-            If UpdateManager.IsUpdateAvailable(Startup.latest_version) AndAlso Not OfferUpdate() Then Return
+            If UpdateManager.IsUpdateAvailable(Startup.latest_version) AndAlso Not OfferUpdate() Then
+                ' The dialog ended the program (Application.Exit) inside its own modal loop, which
+                ' under Mono leaves the main loop waiting with no window.
+                Environment.Exit(0)
+            End If
 
             If Startup.announcement IsNot Nothing Then
                 lblAnnouncement.Text = Startup.announcement.title & vbLf & Startup.announcement.message
@@ -100,7 +105,7 @@ Partial Public Class Form1
             End If
 
             dialog.ShowDialog(Me)
-            Return Not IsDisposed AndAlso (dialog.DialogResult = DialogResult.OK OrElse Not dialog.ForceUpdate)
+            Return Not IsDisposed
         End Using
     End Function
 

@@ -249,6 +249,18 @@ Public Class UpdateForm
         End If
     End Sub
 
+    ' The dialog and its banner size are laid out for the designer's font; under Mono, which
+    ' would scale the controls to its own font, the dialog keeps the sizes it was designed with.
+    Protected Overrides ReadOnly Property ScaleChildren As Boolean
+        Get
+            Return Type.GetType("Mono.Runtime") Is Nothing
+        End Get
+    End Property
+
+    Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+        If Type.GetType("Mono.Runtime") Is Nothing Then MyBase.ScaleControl(factor, specified)
+    End Sub
+
     Private Sub UpdateForm_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         CenterBanner()
     End Sub

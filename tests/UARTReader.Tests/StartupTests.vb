@@ -28,16 +28,22 @@ Public Class StartupTests
                   "'banner':{'enabled':true,'display_seconds':1,'images':[{'id':1,'image':'BASE/banner1.png'}]}}")
             Dim shown As New List(Of String)
             Dim form = OpenForm1(server.BaseUrl & "api/startup.php")
+            Dim ticks = 0
             Using AnswerDialogs(
                 Sub(dialog)
-                    Dim update = DirectCast(dialog, UpdateForm)
-                    If Not PumpUntil(Function() update.picBanner.Image IsNot Nothing, 5) Then Return
-                    shown.AddRange({update.lblCurrent.Text, update.lblLatest.Text, update.lblAnnouncement.Text, update.btnContinue.Visible.ToString()})
-                    update.DialogResult = DialogResult.OK
+                    Dim update = TryCast(dialog, UpdateForm)
+                    If update Is Nothing Then
+                        shown.Add(MessageText(dialog))
+                        dialog.Close()
+                    ElseIf update.picBanner.Image IsNot Nothing OrElse ticks > 100 Then
+                        shown.AddRange({update.lblCurrent.Text, update.lblLatest.Text, update.lblAnnouncement.Text, update.btnContinue.Visible.ToString(), (update.picBanner.Image IsNot Nothing).ToString()})
+                        update.DialogResult = DialogResult.OK
+                    End If
+                    ticks += 1
                 End Sub)
-                Assert.True(PumpUntil(Function() shown.Count > 0 AndAlso form.lblAnnouncement.Visible))
+                Assert.True(PumpUntil(Function() form.lblAnnouncement.Visible))
             End Using
-            Assert.Equal({"Current Version : 1.0.0.0", "Latest Version : 1.0.1", "Faster logs", canContinue.ToString()}, shown)
+            Assert.Equal({"Current Version : 1.0.0.0", "Latest Version : 1.0.1", "Faster logs", canContinue.ToString(), "True"}, shown)
             Assert.False(form.IsDisposed)
             form.Close()
         End Using
