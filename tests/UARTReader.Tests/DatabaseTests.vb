@@ -49,14 +49,8 @@ Public Class DatabaseTests
         Dim dataFile = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Memory_Database.csv")
         File.Move(dataFile, dataFile & ".away")
         Try
-            Dim shown As New List(Of String)
             Dim db As (Form As Form1, Box As TextBox, Search As Button, Clear As Button, Grid As DataGridView)
-            Using AnswerDialogs(Sub(dialog)
-                                    shown.Add(MessageText(dialog))
-                                    dialog.Close()
-                                End Sub)
-                db = OpenDatabase("Memory")
-            End Using
+            Dim shown = Messages(Sub() db = OpenDatabase("Memory"))
             Assert.StartsWith("Unable to read the database Memory_Database.csv.", shown.Single())
             Assert.Empty(DataRows(db.Grid))
             db.Box.Text = "emmc"

@@ -45,6 +45,19 @@ Public Module FormDriver
         Return poll
     End Function
 
+    ''' <summary>Runs click, answering the message boxes it opens; returns their texts.</summary>
+    Public Function Messages(click As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Using AnswerDialogs(Sub(dialog)
+                                shown.Add(MessageText(dialog))
+                                dialog.Close()
+                            End Sub)
+            click()
+            PumpUntil(Function() shown.Count > 0, 5)
+        End Using
+        Return shown
+    End Function
+
     Public Function Field(target As Object, name As String, Optional type As Type = Nothing) As Object
         Return If(type, target.GetType()).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function

@@ -20,15 +20,11 @@ Public Class MenuTests
     <Fact>
     Public Sub AModuleButtonSaysItIsNotAvailableAndChangesNoPanel()
         Dim form = OpenForm1("http://127.0.0.1:1/")
-        Dim shown As New List(Of String)
-        Using AnswerDialogs(Sub(dialog)
-                                shown.Add(MessageText(dialog))
-                                dialog.Close()
-                            End Sub)
-            For Each button In {form.Rffe_btn, form.i2c_btn, form.Schematic_btn, form.hwsolution_btn, form.Bitmap_btn}
-                button.PerformClick()
-            Next
-        End Using
+        Dim shown = Messages(Sub()
+                                 For Each button In {form.Rffe_btn, form.i2c_btn, form.Schematic_btn, form.hwsolution_btn, form.Bitmap_btn}
+                                     button.PerformClick()
+                                 Next
+                             End Sub)
         Assert.Equal({"RFFE Tester", "I2C Reader", "Mobile Schematics", "Hardware Solutions", "Bitmaps"}.Select(Function(name) name & " is not available in this version."), shown)
         Assert.True(form.dashboard_panel.Visible)
         Assert.False(form.mblsolutions_btn.Enabled)

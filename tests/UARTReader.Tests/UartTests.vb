@@ -1,16 +1,4 @@
 Public Class UartTests
-    Private Shared Function Messages(form As Form1, click As Action) As List(Of String)
-        Dim shown As New List(Of String)
-        Using AnswerDialogs(Sub(dialog)
-                                shown.Add(MessageText(dialog))
-                                dialog.Close()
-                            End Sub)
-            click()
-            PumpUntil(Function() shown.Count > 0, 5)
-        End Using
-        Return shown
-    End Function
-
     <Fact>
     Public Sub ConnectReadsTheDeviceLogThenSaveAndClose()
         Const port = "/dev/ttyUSB47"
@@ -57,7 +45,7 @@ Public Class UartTests
         Dim form = OpenForm1("http://127.0.0.1:1/")
         form.UART_Menubtn.PerformClick()
         form.comport_combobox.Text = port
-        Dim shown = Messages(form, AddressOf form.Connect_btn.PerformClick)
+        Dim shown = Messages(AddressOf form.Connect_btn.PerformClick)
         Assert.StartsWith(message, shown.Single())
         Assert.False(form.SerialPort1.IsOpen)
         form.Close()
@@ -67,8 +55,8 @@ Public Class UartTests
     Public Sub SaveAndCopyOfAnEmptyLogSayThereIsNothing()
         Dim form = OpenForm1("http://127.0.0.1:1/")
         form.UART_Menubtn.PerformClick()
-        Assert.Equal({"There is no log to save."}, Messages(form, AddressOf form.MenuSave.PerformClick))
-        Assert.Equal({"There is no log to copy."}, Messages(form, AddressOf form.Dev_Test_Btn.PerformClick))
+        Assert.Equal({"There is no log to save."}, Messages(AddressOf form.MenuSave.PerformClick))
+        Assert.Equal({"There is no log to copy."}, Messages(AddressOf form.Dev_Test_Btn.PerformClick))
         form.Close()
     End Sub
 End Class
