@@ -28,8 +28,8 @@ Public Module FormDriver
     End Function
 
     ''' <summary>
-    ''' Until disposed, hands each dialog that opens (any form but Form1) to answer, which must
-    ''' close it.
+    ''' Until disposed, hands each open dialog (any form but Form1) to answer every 50 ms, also
+    ''' inside the dialogs' own modal loops; answer closes the dialog once it has what it needs.
     ''' </summary>
     Public Function AnswerDialogs(answer As Action(Of Form)) As IDisposable
         Dim poll As New Windows.Forms.Timer With {.Interval = 50}

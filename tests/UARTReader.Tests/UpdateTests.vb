@@ -18,6 +18,7 @@ Public Class UpdateTests
         Using server As New LocalServer()
             Dim content = Text.Encoding.UTF8.GetBytes("installer bytes")
             server.Files("/files/setup test.exe") = content
+            ' UpdateForm downloads on the UI thread, which must not deadlock.
             Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
             Dim target = DownloadManager.GetUpdateFile("setup test.exe")
             If File.Exists(target) Then File.Delete(target)
