@@ -171,7 +171,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub LinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked, LinkLabel2.LinkClicked
-        Process.Start("http://" & CType(sender, LinkLabel).Text)
+        Dim address = "http://" & CType(sender, LinkLabel).Text
+        Try
+            Process.Start(address)
+        Catch ex As Exception
+            MessageBox.Show("Unable to open " & address & "." & Environment.NewLine & ex.Message, "RM Analyzer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     ' The content area right of the left menu and below the header shows one panel at a time.

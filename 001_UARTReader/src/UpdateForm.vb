@@ -244,7 +244,8 @@ Public Class UpdateForm
     End Sub
 
     Private Sub UpdateForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        If ForceUpdate AndAlso Me.DialogResult <> DialogResult.OK Then
+        ' Mono's Application.Exit raises FormClosing again (ApplicationExitCall); .NET's does not.
+        If ForceUpdate AndAlso Me.DialogResult <> DialogResult.OK AndAlso e.CloseReason <> CloseReason.ApplicationExitCall Then
             Application.Exit()
         End If
     End Sub

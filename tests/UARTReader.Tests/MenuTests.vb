@@ -40,4 +40,15 @@ Public Class MenuTests
         Assert.Contains("reloaded", form.AIWebView.Text)
         form.Close()
     End Sub
+
+    ' Mono cannot hand an address to a browser: the window stays open and says which address failed.
+    <Fact>
+    Public Sub ADashboardLinkThatCannotBeOpenedSaysSo()
+        Dim form = OpenForm1("http://127.0.0.1:1/")
+        Dim onLinkClicked = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim shown = Messages(Sub() onLinkClicked.Invoke(form.LinkLabel1, {New LinkLabelLinkClickedEventArgs(form.LinkLabel1.Links(0))}))
+        Assert.StartsWith("Unable to open http://www.renriro.in.", Assert.Single(shown))
+        Assert.False(form.IsDisposed)
+        form.Close()
+    End Sub
 End Class

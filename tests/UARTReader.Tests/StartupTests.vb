@@ -49,6 +49,20 @@ Public Class StartupTests
         End Using
     End Sub
 
+    ' Closing a mandatory update without updating ends the program; under Mono, Application.Exit
+    ' raises FormClosing on the dialog again, which must not call it once more.
+    <Fact>
+    Public Sub ClosingAMandatoryUpdateEndsTheProgram()
+        Dim form = OpenForm1("http://127.0.0.1:1/")
+        Assert.True(PumpUntil(Function() form.lblDashboardTitle.Visible))
+        form.GetType().GetField("Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, New StartupConfig With {.latest_version = "1.0.1", .update_mode = "force"})
+        Dim offerUpdate = form.GetType().GetMethod("OfferUpdate", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using AnswerDialogs(Sub(dialog) dialog.Close())
+            Assert.False(CBool(offerUpdate.Invoke(form, Nothing)))
+        End Using
+        Assert.True(form.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub StartOffersNoUpdateWhenTheLatestIsNotNewer()
         Using server As New LocalServer()
