@@ -244,7 +244,7 @@ Public Class UpdateForm
     End Sub
 
     Private Sub UpdateForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Mono's Application.Exit raises FormClosing again (ApplicationExitCall); .NET's does not.
+        ' Application.Exit raises FormClosing (ApplicationExitCall); calling it again from there re-enters under Mono.
         If ForceUpdate AndAlso Me.DialogResult <> DialogResult.OK AndAlso e.CloseReason <> CloseReason.ApplicationExitCall Then
             Application.Exit()
         End If
