@@ -58,7 +58,9 @@ Partial Public Class Form1
         If Startup IsNot Nothing Then
             If Startup.maintenance IsNot Nothing AndAlso Startup.maintenance.enabled Then
                 MessageBox.Show(Startup.maintenance.message, "Maintenance", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Close()
+                ' Closed from the message loop: on a fast answer this runs inside Show, and Mono's Show goes on to use
+                ' the handle of a maximized form that Close has already disposed (ObjectDisposedException).
+                BeginInvoke(New MethodInvoker(AddressOf Close))
                 Return
             End If
 

@@ -19,6 +19,7 @@ Public Module FormDriver
         Return True
     End Function
 
+    ' A fast server lets Load open the startup dialogs before Show returns: start AnswerDialogs first.
     Public Function OpenForm1(startupUrl As String) As Form1
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Environment.SetEnvironmentVariable("RMA_STARTUP_URL", startupUrl)

@@ -27,7 +27,7 @@ Public Class StartupTests
                   "'announcement':{'title':'News','message':'Faster logs'}," &
                   "'banner':{'enabled':true,'display_seconds':1,'images':[{'id':1,'image':'BASE/banner1.png'}]}}")
             Dim shown As New List(Of String)
-            Dim form = OpenForm1(server.BaseUrl & "api/startup.php")
+            Dim form As Form1 = Nothing
             Dim ticks = 0
             Using AnswerDialogs(
                 Sub(dialog)
@@ -41,6 +41,7 @@ Public Class StartupTests
                     End If
                     ticks += 1
                 End Sub)
+                form = OpenForm1(server.BaseUrl & "api/startup.php")
                 Assert.True(PumpUntil(Function() form.lblAnnouncement.Visible))
             End Using
             Assert.Equal({"Current Version : 1.0.0.0", "Latest Version : 1.0.1", "Faster logs", canContinue.ToString(), "True"}, shown)
@@ -68,11 +69,12 @@ Public Class StartupTests
         Using server As New LocalServer()
             Serve(server, "{'latest_version':'1.0.0.0','update_mode':'force'}")
             Dim dialogs As New List(Of Form)
-            Dim form = OpenForm1(server.BaseUrl & "api/startup.php")
+            Dim form As Form1 = Nothing
             Using AnswerDialogs(Sub(dialog)
                                     dialogs.Add(dialog)
                                     dialog.Close()
                                 End Sub)
+                form = OpenForm1(server.BaseUrl & "api/startup.php")
                 Assert.True(PumpUntil(Function() form.lblDashboardTitle.Visible))
             End Using
             Assert.Empty(dialogs)
@@ -85,11 +87,12 @@ Public Class StartupTests
         Using server As New LocalServer()
             Serve(server, "{'latest_version':'9.0','maintenance':{'enabled':true,'message':'Back at noon'}}")
             Dim messages As New List(Of String)
-            Dim form = OpenForm1(server.BaseUrl & "api/startup.php")
+            Dim form As Form1 = Nothing
             Using AnswerDialogs(Sub(dialog)
                                     messages.Add(MessageText(dialog))
                                     dialog.Close()
                                 End Sub)
+                form = OpenForm1(server.BaseUrl & "api/startup.php")
                 Assert.True(PumpUntil(Function() form.IsDisposed))
             End Using
             Assert.Equal({"Back at noon"}, messages)
