@@ -9,6 +9,7 @@ Partial Class UpdateForm
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then BannerTimer.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try
