@@ -292,7 +292,7 @@ Public Class UpdateForm
         Try
             Await DownloadBanners()
 
-            If BannerImages Is Nothing OrElse BannerImages.Count = 0 Then
+            If IsDisposed OrElse BannerImages Is Nothing OrElse BannerImages.Count = 0 Then
                 HideBanner()
                 Return
             End If
