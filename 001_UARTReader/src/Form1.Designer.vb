@@ -61,9 +61,9 @@ Partial Public Class Form1
     Friend WithEvents ic_insidepanel As TableLayoutPanel
     Friend WithEvents Right_Red As Panel
     Friend WithEvents TableLayoutPanel6 As TableLayoutPanel
-    Friend WithEvents suggestions_Table As TableLayoutPanel
-    Friend WithEvents Suggestions_Heading_lbl As Label
-    Friend WithEvents IC_Textbox As Zuby.ADGV.AdvancedDataGridView
+    Friend WithEvents UARTLog_Table As TableLayoutPanel
+    Friend WithEvents UARTLog_Heading_lbl As Label
+    Friend WithEvents IC_Table As Zuby.ADGV.AdvancedDataGridView
     Friend WithEvents Schematic_btn As Button
     Friend WithEvents Bitmap_btn As Button
     Friend WithEvents UART_Textbox As TextBox
@@ -82,7 +82,7 @@ Partial Public Class Form1
     Friend WithEvents LinkLabel2 As LinkLabel
     Friend WithEvents Label3 As Label
     Friend WithEvents Connect_btn As Button
-    Friend WithEvents Dev_Test_Btn As Button
+    Friend WithEvents CopyLog_btn As Button
     Friend WithEvents TableLayoutPanel12 As TableLayoutPanel
     Friend WithEvents Btn_Refresh_gpt As Button
 

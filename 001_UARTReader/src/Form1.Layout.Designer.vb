@@ -31,20 +31,20 @@ Partial Class Form1
         UART_Panel = New Panel()
         uart_inside_layout = New TableLayoutPanel()
         TableLayoutPanel6 = New TableLayoutPanel()
-        suggestions_Table = New TableLayoutPanel()
+        UARTLog_Table = New TableLayoutPanel()
         UART_Textbox = New TextBox()
         TableLayoutPanel7 = New TableLayoutPanel()
         AIWebView = New Microsoft.Web.WebView2.WinForms.WebView2()
         TableLayoutPanel2 = New TableLayoutPanel()
         Connect_btn = New Button()
-        Suggestions_Heading_lbl = New Label()
-        Dev_Test_Btn = New Button()
+        UARTLog_Heading_lbl = New Label()
+        CopyLog_btn = New Button()
         TableLayoutPanel12 = New TableLayoutPanel()
         Btn_Refresh_gpt = New Button()
         Label1 = New Label()
         ICFinder_Panel = New Panel()
         ic_insidepanel = New TableLayoutPanel()
-        IC_Textbox = New Zuby.ADGV.AdvancedDataGridView()
+        IC_Table = New Zuby.ADGV.AdvancedDataGridView()
         TableLayoutPanel4 = New TableLayoutPanel()
         IC_txtSearch = New TextBox()
         IC_btnSearch = New Button()
@@ -82,14 +82,14 @@ Partial Class Form1
         UART_Panel.SuspendLayout()
         uart_inside_layout.SuspendLayout()
         TableLayoutPanel6.SuspendLayout()
-        suggestions_Table.SuspendLayout()
+        UARTLog_Table.SuspendLayout()
         TableLayoutPanel7.SuspendLayout()
         CType(AIWebView, ComponentModel.ISupportInitialize).BeginInit()
         TableLayoutPanel2.SuspendLayout()
         TableLayoutPanel12.SuspendLayout()
         ICFinder_Panel.SuspendLayout()
         ic_insidepanel.SuspendLayout()
-        CType(IC_Textbox, ComponentModel.ISupportInitialize).BeginInit()
+        CType(IC_Table, ComponentModel.ISupportInitialize).BeginInit()
         TableLayoutPanel4.SuspendLayout()
         Memory_Panel.SuspendLayout()
         CType(Memory_Table, ComponentModel.ISupportInitialize).BeginInit()
@@ -287,7 +287,7 @@ Partial Class Form1
         TableLayoutPanel6.ColumnCount = 2
         TableLayoutPanel6.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 40F))
         TableLayoutPanel6.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 60F))
-        TableLayoutPanel6.Controls.Add(suggestions_Table, 0, 1)
+        TableLayoutPanel6.Controls.Add(UARTLog_Table, 0, 1)
         TableLayoutPanel6.Controls.Add(TableLayoutPanel7, 1, 1)
         TableLayoutPanel6.Controls.Add(TableLayoutPanel2, 0, 0)
         TableLayoutPanel6.Controls.Add(TableLayoutPanel12, 1, 0)
@@ -299,18 +299,18 @@ Partial Class Form1
         TableLayoutPanel6.RowStyles.Add(New RowStyle(SizeType.Percent, 100F))
         TableLayoutPanel6.Size = New Size(1128, 555)
         TableLayoutPanel6.TabIndex = 1
-        ' suggestions_Table
-        suggestions_Table.ColumnCount = 1
-        suggestions_Table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100F))
-        suggestions_Table.Controls.Add(UART_Textbox, 0, 0)
-        suggestions_Table.Dock = DockStyle.Fill
-        suggestions_Table.Location = New Point(3, 53)
-        suggestions_Table.Name = "suggestions_Table"
-        suggestions_Table.RowCount = 1
-        suggestions_Table.RowStyles.Add(New RowStyle(SizeType.Percent, 100F))
-        suggestions_Table.RowStyles.Add(New RowStyle(SizeType.Absolute, 20F))
-        suggestions_Table.Size = New Size(445, 499)
-        suggestions_Table.TabIndex = 3
+        ' UARTLog_Table
+        UARTLog_Table.ColumnCount = 1
+        UARTLog_Table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100F))
+        UARTLog_Table.Controls.Add(UART_Textbox, 0, 0)
+        UARTLog_Table.Dock = DockStyle.Fill
+        UARTLog_Table.Location = New Point(3, 53)
+        UARTLog_Table.Name = "UARTLog_Table"
+        UARTLog_Table.RowCount = 1
+        UARTLog_Table.RowStyles.Add(New RowStyle(SizeType.Percent, 100F))
+        UARTLog_Table.RowStyles.Add(New RowStyle(SizeType.Absolute, 20F))
+        UARTLog_Table.Size = New Size(445, 499)
+        UARTLog_Table.TabIndex = 3
         ' UART_Textbox
         UART_Textbox.BackColor = Color.LightGray
         UART_Textbox.BorderStyle = BorderStyle.None
@@ -353,8 +353,8 @@ Partial Class Form1
         TableLayoutPanel2.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 40F))
         TableLayoutPanel2.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 19.999996F))
         TableLayoutPanel2.Controls.Add(Connect_btn, 1, 0)
-        TableLayoutPanel2.Controls.Add(Suggestions_Heading_lbl, 0, 0)
-        TableLayoutPanel2.Controls.Add(Dev_Test_Btn, 2, 0)
+        TableLayoutPanel2.Controls.Add(UARTLog_Heading_lbl, 0, 0)
+        TableLayoutPanel2.Controls.Add(CopyLog_btn, 2, 0)
         TableLayoutPanel2.Dock = DockStyle.Fill
         TableLayoutPanel2.Location = New Point(3, 3)
         TableLayoutPanel2.Name = "TableLayoutPanel2"
@@ -373,26 +373,26 @@ Partial Class Form1
         Connect_btn.TabIndex = 15
         Connect_btn.Text = "Connect Mobile"
         Connect_btn.UseVisualStyleBackColor = False
-        ' Suggestions_Heading_lbl
-        Suggestions_Heading_lbl.AutoSize = True
-        Suggestions_Heading_lbl.Font = New Font("Sitka Heading", 12F, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, CByte(0))
-        Suggestions_Heading_lbl.Location = New Point(3, 0)
-        Suggestions_Heading_lbl.Name = "Suggestions_Heading_lbl"
-        Suggestions_Heading_lbl.Size = New Size(125, 35)
-        Suggestions_Heading_lbl.TabIndex = 1
-        Suggestions_Heading_lbl.Text = "UART LOG"
-        Suggestions_Heading_lbl.TextAlign = ContentAlignment.MiddleCenter
-        ' Dev_Test_Btn
-        Dev_Test_Btn.BackColor = Color.MediumSeaGreen
-        Dev_Test_Btn.Dock = DockStyle.Fill
-        Dev_Test_Btn.ForeColor = Color.White
-        Dev_Test_Btn.Location = New Point(356, 0)
-        Dev_Test_Btn.Margin = New Padding(0)
-        Dev_Test_Btn.Name = "Dev_Test_Btn"
-        Dev_Test_Btn.Size = New Size(89, 44)
-        Dev_Test_Btn.TabIndex = 14
-        Dev_Test_Btn.Text = "Copy Log"
-        Dev_Test_Btn.UseVisualStyleBackColor = False
+        ' UARTLog_Heading_lbl
+        UARTLog_Heading_lbl.AutoSize = True
+        UARTLog_Heading_lbl.Font = New Font("Sitka Heading", 12F, FontStyle.Bold Or FontStyle.Italic, GraphicsUnit.Point, CByte(0))
+        UARTLog_Heading_lbl.Location = New Point(3, 0)
+        UARTLog_Heading_lbl.Name = "UARTLog_Heading_lbl"
+        UARTLog_Heading_lbl.Size = New Size(125, 35)
+        UARTLog_Heading_lbl.TabIndex = 1
+        UARTLog_Heading_lbl.Text = "UART LOG"
+        UARTLog_Heading_lbl.TextAlign = ContentAlignment.MiddleCenter
+        ' CopyLog_btn
+        CopyLog_btn.BackColor = Color.MediumSeaGreen
+        CopyLog_btn.Dock = DockStyle.Fill
+        CopyLog_btn.ForeColor = Color.White
+        CopyLog_btn.Location = New Point(356, 0)
+        CopyLog_btn.Margin = New Padding(0)
+        CopyLog_btn.Name = "CopyLog_btn"
+        CopyLog_btn.Size = New Size(89, 44)
+        CopyLog_btn.TabIndex = 14
+        CopyLog_btn.Text = "Copy Log"
+        CopyLog_btn.UseVisualStyleBackColor = False
         ' TableLayoutPanel12
         TableLayoutPanel12.ColumnCount = 2
         TableLayoutPanel12.ColumnStyles.Add(New ColumnStyle())
@@ -437,7 +437,7 @@ Partial Class Form1
         ' ic_insidepanel
         ic_insidepanel.ColumnCount = 1
         ic_insidepanel.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100F))
-        ic_insidepanel.Controls.Add(IC_Textbox, 0, 1)
+        ic_insidepanel.Controls.Add(IC_Table, 0, 1)
         ic_insidepanel.Controls.Add(TableLayoutPanel4, 0, 0)
         ic_insidepanel.Dock = DockStyle.Fill
         ic_insidepanel.Location = New Point(0, 0)
@@ -448,19 +448,19 @@ Partial Class Form1
         ic_insidepanel.RowStyles.Add(New RowStyle(SizeType.Percent, 100F))
         ic_insidepanel.Size = New Size(831, 412)
         ic_insidepanel.TabIndex = 7
-        ' IC_Textbox
-        IC_Textbox.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        IC_Textbox.Dock = DockStyle.Fill
-        IC_Textbox.FilterAndSortEnabled = True
-        IC_Textbox.FilterStringChangedInvokeBeforeDatasourceUpdate = True
-        IC_Textbox.Location = New Point(3, 53)
-        IC_Textbox.MaxFilterButtonImageHeight = 23
-        IC_Textbox.Name = "IC_Textbox"
-        IC_Textbox.RightToLeft = RightToLeft.No
-        IC_Textbox.RowHeadersWidth = 62
-        IC_Textbox.Size = New Size(825, 356)
-        IC_Textbox.SortStringChangedInvokeBeforeDatasourceUpdate = True
-        IC_Textbox.TabIndex = 25
+        ' IC_Table
+        IC_Table.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        IC_Table.Dock = DockStyle.Fill
+        IC_Table.FilterAndSortEnabled = True
+        IC_Table.FilterStringChangedInvokeBeforeDatasourceUpdate = True
+        IC_Table.Location = New Point(3, 53)
+        IC_Table.MaxFilterButtonImageHeight = 23
+        IC_Table.Name = "IC_Table"
+        IC_Table.RightToLeft = RightToLeft.No
+        IC_Table.RowHeadersWidth = 62
+        IC_Table.Size = New Size(825, 356)
+        IC_Table.SortStringChangedInvokeBeforeDatasourceUpdate = True
+        IC_Table.TabIndex = 25
         ' TableLayoutPanel4
         TableLayoutPanel4.ColumnCount = 5
         TableLayoutPanel4.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, 250F))
@@ -922,8 +922,8 @@ Partial Class Form1
         UART_Panel.ResumeLayout(False)
         uart_inside_layout.ResumeLayout(False)
         TableLayoutPanel6.ResumeLayout(False)
-        suggestions_Table.ResumeLayout(False)
-        suggestions_Table.PerformLayout()
+        UARTLog_Table.ResumeLayout(False)
+        UARTLog_Table.PerformLayout()
         TableLayoutPanel7.ResumeLayout(False)
         CType(AIWebView, ComponentModel.ISupportInitialize).EndInit()
         TableLayoutPanel2.ResumeLayout(False)
@@ -932,7 +932,7 @@ Partial Class Form1
         TableLayoutPanel12.PerformLayout()
         ICFinder_Panel.ResumeLayout(False)
         ic_insidepanel.ResumeLayout(False)
-        CType(IC_Textbox, ComponentModel.ISupportInitialize).EndInit()
+        CType(IC_Table, ComponentModel.ISupportInitialize).EndInit()
         TableLayoutPanel4.ResumeLayout(False)
         TableLayoutPanel4.PerformLayout()
         Memory_Panel.ResumeLayout(False)

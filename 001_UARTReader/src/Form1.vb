@@ -195,7 +195,7 @@ Partial Public Class Form1
 
     Private Sub ICFinder_Menubtn_Click(sender As Object, e As EventArgs) Handles ICFinder_Menubtn.Click
         ShowPanel(ICFinder_Panel)
-        LoadDatabase(IC_Textbox, "IC_Database.csv")
+        LoadDatabase(IC_Table, "IC_Database.csv")
     End Sub
 
     Private Sub MemoryFinder_Menubtn_Click(sender As Object, e As EventArgs) Handles MemoryFinder_Menubtn.Click
@@ -352,7 +352,7 @@ Partial Public Class Form1
         End Using
     End Sub
 
-    Private Sub CopyLog_Click(sender As Object, e As EventArgs) Handles MenuCopy.Click, Dev_Test_Btn.Click
+    Private Sub CopyLog_Click(sender As Object, e As EventArgs) Handles MenuCopy.Click, CopyLog_btn.Click
         If UART_Textbox.TextLength = 0 Then
             MessageBox.Show("There is no log to copy.", "UART", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return

@@ -3,7 +3,7 @@ Public Class DatabaseTests
         Dim form = OpenForm1("http://127.0.0.1:1/")
         If database = "IC" Then
             form.ICFinder_Menubtn.PerformClick()
-            Return (form, form.IC_txtSearch, form.IC_btnSearch, form.IC_clearbtn, form.IC_Textbox)
+            Return (form, form.IC_txtSearch, form.IC_btnSearch, form.IC_clearbtn, form.IC_Table)
         End If
         form.MemoryFinder_Menubtn.PerformClick()
         Return (form, form.txt_memorysearch, form.memorySearch_btn, form.clear_btn, form.Memory_Table)

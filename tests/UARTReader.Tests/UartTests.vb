@@ -56,7 +56,7 @@ Public Class UartTests
         Dim form = OpenForm1("http://127.0.0.1:1/")
         form.UART_Menubtn.PerformClick()
         Assert.Equal({"There is no log to save."}, Messages(AddressOf form.MenuSave.PerformClick))
-        Assert.Equal({"There is no log to copy."}, Messages(AddressOf form.Dev_Test_Btn.PerformClick))
+        Assert.Equal({"There is no log to copy."}, Messages(AddressOf form.CopyLog_btn.PerformClick))
         form.Close()
     End Sub
 End Class
