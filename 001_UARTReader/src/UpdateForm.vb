@@ -48,9 +48,7 @@ Public Class UpdateForm
             BannerIndex = 0
         End If
 
-        Dim imagePath As String = BannerImages(BannerIndex)
-
-        Return LoadBanner(imagePath)
+        Return LoadBanner(BannerImages(BannerIndex))
     End Function
 
     Private Function LoadBanner(filePath As String) As Boolean

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Text
-Imports System.Runtime.ExceptionServices
 
 Public Class UpdaterForm
 
@@ -15,8 +13,7 @@ Public Class UpdaterForm
     End Sub
 
     Private Sub SetProgress(ByVal value As Integer)
-        ' ProgressBar.Value throws outside its 0 to 100 range, so out-of-range values are clamped
-        ' first.
+        ' ProgressBar.Value throws outside its 0 to 100 range, so out-of-range values are clamped first.
         If value < 0 Then value = 0
         If value > 100 Then value = 100
         ProgressBar1.Value = value
@@ -30,15 +27,7 @@ Public Class UpdaterForm
         Try
             Dim args = Environment.GetCommandLineArgs
 
-            'debug
-            Dim debugText = New StringBuilder()
-
-            For x = 0 To args.Length - 1
-                debugText.AppendLine($"args({x}) = [{args(x)}]")
-            Next
-
-            ' args(0) is the updater's own path, so four real arguments mean a length of at least
-            ' 5.
+            ' args(0) is the updater's own path, so four real arguments mean a length of at least 5.
             If args.Length < 5 Then
                 MessageBox.Show("Invalid updater arguments.", "RMA Updater", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
@@ -80,7 +69,7 @@ Public Class UpdaterForm
             ' throws, which is caught below.
             Dim psi As New ProcessStartInfo() With {
                 .FileName = _installerFile,
-                .WorkingDirectory = System.IO.Path.GetDirectoryName(_installerFile),
+                .WorkingDirectory = Path.GetDirectoryName(_installerFile),
                 .UseShellExecute = True,
                 .Verb = "runas",
                 .Arguments = "/VERYSILENT /SUPPRESSMSGBOXES /NORESTART"
